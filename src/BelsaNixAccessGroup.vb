@@ -1,0 +1,10 @@
+''' <summary>
+''' Holds one web-service Group in a public field; the constructor sets nothing.
+''' </summary>
+Public Class BelsaNixAccessGroup
+    Public actadepartment As BelsaNixWSDL.Group
+
+    Public Sub New()
+
+    End Sub
+End Class
