@@ -143,6 +143,41 @@ Namespace BelsaNixWSDL
     End Enum
     
     ''' <summary>
+    ''' The program names none of the members of eventType and triggerType, so each holds only the
+    ''' two that a new Log or Trigger can carry: IN, the default, and OUT.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.233"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.dalravik.com/BelsaNix.xsd")>  _
+    Public Enum eventType
+        
+        [IN]
+        
+        OUT
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.233"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.dalravik.com/BelsaNix.xsd")>  _
+    Public Enum triggerType
+        
+        [IN]
+        
+        OUT
+    End Enum
+    
+    ''' <summary>
+    ''' One item of getFullLogs' detailLogs array. The program reads none of its members.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.233"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.dalravik.com/BelsaNix.xsd")>  _
+    Public Class LogDetail
+    End Class
+    
+    ''' <summary>
     ''' Every CompletedEventArgs class here follows one pattern. The proxy passes an object array of
     ''' the call's return value and any out values in WSDL order. Each property reads its own slot
     ''' only after checking for failure or cancellation.
@@ -936,6 +971,189 @@ Namespace BelsaNixWSDL
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
     Public Delegate Sub deleteUserMessageCompletedEventHandler(ByVal sender As Object, ByVal e As deleteUserMessageCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getAPIVersionCompletedEventHandler(ByVal sender As Object, ByVal e As getAPIVersionCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getAutoInOutCompletedEventHandler(ByVal sender As Object, ByVal e As getAutoInOutCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getCaptureFingerprintCompletedEventHandler(ByVal sender As Object, ByVal e As getCaptureFingerprintCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getDepartmentsCompletedEventHandler(ByVal sender As Object, ByVal e As getDepartmentsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getFpSecurityLevelCompletedEventHandler(ByVal sender As Object, ByVal e As getFpSecurityLevelCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getFullLogsCompletedEventHandler(ByVal sender As Object, ByVal e As getFullLogsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getGroupsCompletedEventHandler(ByVal sender As Object, ByVal e As getGroupsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getJobCodesCompletedEventHandler(ByVal sender As Object, ByVal e As getJobCodesCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getJobCodeSettingsCompletedEventHandler(ByVal sender As Object, ByVal e As getJobCodeSettingsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getLogPhotoCompletedEventHandler(ByVal sender As Object, ByVal e As getLogPhotoCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getLogsCompletedEventHandler(ByVal sender As Object, ByVal e As getLogsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getLogUnauthorizedEventCompletedEventHandler(ByVal sender As Object, ByVal e As getLogUnauthorizedEventCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getMyselfCompletedEventHandler(ByVal sender As Object, ByVal e As getMyselfCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getRegisteredAgentsCompletedEventHandler(ByVal sender As Object, ByVal e As getRegisteredAgentsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getRelayDelayCompletedEventHandler(ByVal sender As Object, ByVal e As getRelayDelayCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getRelayOptionCompletedEventHandler(ByVal sender As Object, ByVal e As getRelayOptionCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getSNTPCompletedEventHandler(ByVal sender As Object, ByVal e As getSNTPCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getSNTPServerCompletedEventHandler(ByVal sender As Object, ByVal e As getSNTPServerCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getTerminalDateTimeCompletedEventHandler(ByVal sender As Object, ByVal e As getTerminalDateTimeCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getTerminalListCompletedEventHandler(ByVal sender As Object, ByVal e As getTerminalListCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getTerminalStatusCompletedEventHandler(ByVal sender As Object, ByVal e As getTerminalStatusCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getTimeZoneCompletedEventHandler(ByVal sender As Object, ByVal e As getTimeZoneCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getTriggersCompletedEventHandler(ByVal sender As Object, ByVal e As getTriggersCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getUserBatchCompletedEventHandler(ByVal sender As Object, ByVal e As getUserBatchCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getUserCountCompletedEventHandler(ByVal sender As Object, ByVal e As getUserCountCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getUserMessageCompletedEventHandler(ByVal sender As Object, ByVal e As getUserMessageCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getUsersCompletedEventHandler(ByVal sender As Object, ByVal e As getUsersCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub getUsersDbCompletedEventHandler(ByVal sender As Object, ByVal e As getUsersDbCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub initCaptureFPCompletedEventHandler(ByVal sender As Object, ByVal e As initCaptureFPCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub lockCompletedEventHandler(ByVal sender As Object, ByVal e As lockCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub loginCompletedEventHandler(ByVal sender As Object, ByVal e As loginCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub logoutCompletedEventHandler(ByVal sender As Object, ByVal e As logoutCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub nopCompletedEventHandler(ByVal sender As Object, ByVal e As nopCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub openDoorCompletedEventHandler(ByVal sender As Object, ByVal e As openDoorCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub openRelayCompletedEventHandler(ByVal sender As Object, ByVal e As openRelayCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub pollLogCompletedEventHandler(ByVal sender As Object, ByVal e As pollLogCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub registerAgentCompletedEventHandler(ByVal sender As Object, ByVal e As registerAgentCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub registerFPUserCompletedEventHandler(ByVal sender As Object, ByVal e As registerFPUserCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub resetLogCompletedEventHandler(ByVal sender As Object, ByVal e As resetLogCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub setAutoInOutCompletedEventHandler(ByVal sender As Object, ByVal e As setAutoInOutCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub setFpSecurityLevelCompletedEventHandler(ByVal sender As Object, ByVal e As setFpSecurityLevelCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub setLogUnauthorizedEventCompletedEventHandler(ByVal sender As Object, ByVal e As setLogUnauthorizedEventCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub setRelayDelayCompletedEventHandler(ByVal sender As Object, ByVal e As setRelayDelayCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub setRelayOptionCompletedEventHandler(ByVal sender As Object, ByVal e As setRelayOptionCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub setSNTPCompletedEventHandler(ByVal sender As Object, ByVal e As setSNTPCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub setSNTPServerCompletedEventHandler(ByVal sender As Object, ByVal e As setSNTPServerCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub setTerminalDateTimeCompletedEventHandler(ByVal sender As Object, ByVal e As setTerminalDateTimeCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub setTimeZoneCompletedEventHandler(ByVal sender As Object, ByVal e As setTimeZoneCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub systemBackupCompletedEventHandler(ByVal sender As Object, ByVal e As systemBackupCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub systemRestoreCompletedEventHandler(ByVal sender As Object, ByVal e As systemRestoreCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub unlockCompletedEventHandler(ByVal sender As Object, ByVal e As unlockCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub unregisterAgentCompletedEventHandler(ByVal sender As Object, ByVal e As unregisterAgentCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub updateDepartmentCompletedEventHandler(ByVal sender As Object, ByVal e As updateDepartmentCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub updateGroupCompletedEventHandler(ByVal sender As Object, ByVal e As updateGroupCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub updateJobCodesCompletedEventHandler(ByVal sender As Object, ByVal e As updateJobCodesCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub updateJobCodeSettingsCompletedEventHandler(ByVal sender As Object, ByVal e As updateJobCodeSettingsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub updateMyselfCompletedEventHandler(ByVal sender As Object, ByVal e As updateMyselfCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub updateTriggerCompletedEventHandler(ByVal sender As Object, ByVal e As updateTriggerCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub updateUserCompletedEventHandler(ByVal sender As Object, ByVal e As updateUserCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub updateUserMessageCompletedEventHandler(ByVal sender As Object, ByVal e As updateUserMessageCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub updateUsersCompletedEventHandler(ByVal sender As Object, ByVal e As updateUsersCompletedEventArgs)
     
     ''' <summary>
     ''' RemoteBackupStart, GetChunk and RemoteBackupEnd each have their own completion event. A
