@@ -61,7 +61,8 @@ Public Class DataEx
             RaiseEvent UpLogs(Message, StatusMessage)
         Next
         StatusMessage = ""
-        Message = Message & UsersAdded.ToString & " Users Uploaded!" & (ControlChars.NewLine)
+        Message = UsersAdded.ToString & " Users Uploaded!" & (ControlChars.NewLine)
+        RaiseEvent UpLogs(Message, StatusMessage)
         Try
             BelsaNixGate.logout(CLng(SessionString))
         Catch ex3 As Exception
