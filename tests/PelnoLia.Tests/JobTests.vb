@@ -1,0 +1,130 @@
+Imports System.IO
+Imports System.Threading
+Imports System.Windows.Forms
+Imports PelnoLia.BelsaNixWSDL
+Imports Xunit
+
+''' <summary>Each job of the program, run against the terminal's stand-in.</summary>
+Public Class JobTests
+    Private Const Kim As String = "2001,Lee,Kim,,0,,,55,800001,2,True,False,False,True,False"
+    Private Const Ola As String = "2002,Berg,Ola,J,1,,,66,800002,3,True,True,False,False,False"
+
+    <Fact>
+    Public Sub UploadAddsEachUserThatReadCSVReadThroughTheWorker()
+        Using terminal As New StandIn()
+            Dim form As New frmMain()
+            form.txtIP.Text = terminal.Host
+            csvusers = Read(True, Header, Kim, Ola)
+
+            RunUpload(form)
+
+            ' The per-user lines pass through one shared field and may be overtaken by the next
+            ' user's; the closing lines come after the last user.
+            Assert.EndsWith(vbCrLf & "2 Users Uploaded!" & vbCrLf & "Operation Completed!", form.txtLog.Text)
+            Assert.Equal({"A999", "1001", "1002", "2001", "2002"}, terminal.UserIDs())
+            form.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UploadAsksOnceOnAnExistingUserAndYesUpdatesItAndTheLaterOnes()
+        Using terminal As New StandIn()
+            Dim form As New frmMain()
+            form.txtIP.Text = terminal.Host
+            csvusers = Read(True, Header, "1001,Smyth,Anna,,0,,,1234,700123,2,True,True,False,True,True", Kim,
+                            "1002,Jones,Benjamin,,0,,,,700456,3,False,False,True,False,False")
+            Dim question As Thread = Answer("Existing Users", DialogResult.Yes)
+
+            RunUpload(form)
+
+            Assert.False(question.IsAlive)
+            Assert.EndsWith(vbCrLf & "3 Users Uploaded!" & vbCrLf & "Operation Completed!", form.txtLog.Text)
+            Assert.Equal({"A999", "1001", "1002", "2001"}, terminal.UserIDs())
+            Dim gate As BelsaNix = terminal.Client()
+            Dim users As User() = gate.getUsers(gate.login("A999", "1"), New getUsersCriteria())
+            Assert.Equal("Smyth", users.Single(Function(u) u.userID = "1001").lastName)
+            Assert.False(users.Single(Function(u) u.userID = "1002").status.active)
+            form.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CancelUploadStopsBeforeTheNextUserAndGivesTheControlsBack()
+        Using terminal As New StandIn()
+            Dim form As New frmMain()
+            form.Show()
+            form.txtIP.Text = terminal.Host
+            form.txtIP.Enabled = False
+            form.btnCancelUp.Visible = True
+            form.btnCancelUp.Enabled = True
+            csvusers = Read(True, Header, Kim, Ola)
+
+            RunUpload(form, cancel:=True)
+
+            Assert.EndsWith(vbCrLf & "0 Users Uploaded!" & vbCrLf & "Operation Cancelled by User!", form.txtLog.Text)
+            Assert.True(form.txtIP.Enabled)
+            Assert.False(form.btnCancelUp.Visible)
+            Assert.Equal({"A999", "1001", "1002"}, terminal.UserIDs())
+            form.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DownloadWritesWhatTheTerminalHoldsWithDepartmentAndGroupNames()
+        Using terminal As New StandIn()
+            Dim gate As BelsaNix = terminal.Client()
+            Dim session As Long = gate.login("A999", "1")
+            Dim file As String = Path.GetTempFileName()
+            Dim log As String = ""
+
+            WriteCSV(gate.getUsers(session, New getUsersCriteria()), gate.getDepartments(session, 0, False),
+                     gate.getGroups(session, New getGroupsCriteria()), file, log, True)
+
+            Assert.Equal({Header,
+                          "A999,Admin,Terminal,,3,Office,Office/Staff,1,,2,True,False,False,True,False",
+                          "1001,Smith,Anna,M,0,Office | Warehouse,Office/Staff | Warehouse/Day Shift,1234,700123,2,True,True,False,True,True",
+                          "1002,Jones,Ben,,0,Security,Security/Night Shift,,700456,3,True,False,True,False,False"},
+                         IO.File.ReadAllLines(file))
+            Assert.Equal("1: A999 - Admin, Terminal Added" & vbNewLine & "2: 1001 - Smith, Anna Added" & vbNewLine &
+                         "3: 1002 - Jones, Ben Added" & vbNewLine, log)
+            Assert.Equal("OK", gate.logout(session))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DataExUploadsItsUsersAndHandsOnEveryLineThroughUpLogs()
+        Using terminal As New StandIn()
+            Dim exchange As New DataEx()
+            exchange.Users = Read(True, Header, Kim, Ola)
+            exchange.IP = terminal.Host
+            exchange.User = "A999"
+            exchange.Passwd = "1"
+            Dim lines As New List(Of String)
+            AddHandler exchange.UpLogs, Sub(line, status) If line <> "" Then lines.Add(line)
+
+            exchange.UsersUp()
+
+            Assert.Equal({"Found the Following Users: " & vbCrLf, "(1) Added: 2001 - Kim  Lee" & vbCrLf,
+                          "(2) Added: 2002 - Ola  Berg" & vbCrLf, "2 Users Uploaded!" & vbCrLf}, lines)
+            Assert.Equal({"A999", "1001", "1002", "2001", "2002"}, terminal.UserIDs())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoginAsyncRaisesLoginCompletedWithTheSessionID()
+        Using terminal As New StandIn()
+            Dim gate As BelsaNix = terminal.Client()
+            Dim completed As loginCompletedEventArgs = Nothing
+            Dim done As New ManualResetEvent(False)
+            AddHandler gate.loginCompleted, Sub(sender, e)
+                                                completed = e
+                                                done.Set()
+                                            End Sub
+
+            gate.loginAsync("A999", "1")
+
+            Assert.True(done.WaitOne(30000))
+            Assert.Equal("OK", gate.logout(completed.Result))
+        End Using
+    End Sub
+End Class
