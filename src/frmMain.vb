@@ -12,10 +12,11 @@ Public Class frmMain
         If worker.CancellationPending Then e.Cancel = True
     End Sub
     ''' <summary>
-    ''' Runs on the UI thread, so the shared status and newlogline fields are shown here rather than
-    ''' from the worker.
+    ''' Runs on the UI thread, so the shared status field and the log line that comes with the
+    ''' report are shown here rather than from the worker.
     ''' </summary>
     Private Sub BackgroundWorkerUp_ProgressChanged(ByVal sender As Object, ByVal e As ProgressChangedEventArgs) Handles BackgroundWorkerUp.ProgressChanged
+        newlogline = CStr(e.UserState)
         UpdateStatus()
         ProgressBar.Visible = True
         If e.ProgressPercentage >= 1 & e.ProgressPercentage <= 100 Then
@@ -50,6 +51,9 @@ Public Class frmMain
         Dim erroring As ACTION = ACTION.UNDECLARED
         Dim NewSessionID As String = ""
         Dim percentcomplete As Integer
+        ' Each log line travels with its own progress report. A line left in the shared field
+        ' could be overwritten by the next one before the UI thread had shown it.
+        Dim newlogline As String
         'Create a new instance of BelsaNix
         Dim myAtekDB As New BelsaNixWSDL.BelsaNix()
         myAtekDB.Url = "http://" & txtIP.Text.Trim & "/cgi-bin/rpcrouter"
@@ -60,7 +64,7 @@ Public Class frmMain
             Exit Sub
         End Try
         newlogline = "Found the Following Users: "
-        workerlink.ReportProgress(1)
+        workerlink.ReportProgress(1, newlogline)
 
         'Loop through the ArrayList of Users and add them to the BelsaNix
         For Each usr As BelsaNixWSDL.User In csvusers
@@ -82,7 +86,7 @@ Public Class frmMain
                 myAtekDB.addUser(NewSessionID, usr)
                 'Print a log message so we know what's happening
                 newlogline = "(" & normalstep.ToString & ") Added: " & usr.userID.ToString & " - " & usr.firstName & "  " & usr.lastName
-                workerlink.ReportProgress(percentcomplete)
+                workerlink.ReportProgress(percentcomplete, newlogline)
                 ' Counts only users that were added or updated. Skipped and failed users do not
                 ' advance it, so it also drives the progress ratio.
                 normalstep += 1
@@ -102,7 +106,7 @@ Public Class frmMain
                     If existing = ACTION.DONOTIGNORE Then 'Update the user
                         myAtekDB.updateUser(NewSessionID, usr.userID.Trim, usr)
                         newlogline = "(" & normalstep.ToString & ") Updated: " & usr.userID & " - " & usr.firstName & "  " & usr.lastName
-                        workerlink.ReportProgress(percentcomplete)
+                        workerlink.ReportProgress(percentcomplete, newlogline)
                         normalstep += 1
                     End If
                 Else 'Some other error occured...
@@ -126,9 +130,9 @@ Public Class frmMain
         ' Reporting again makes UpdateStatus show the summary line. The value is kept at 1 or more
         ' to stay within the bar's minimum.
         If percentcomplete > 1 Then
-            workerlink.ReportProgress(percentcomplete - 1)
+            workerlink.ReportProgress(percentcomplete - 1, newlogline)
         Else
-            workerlink.ReportProgress(1)
+            workerlink.ReportProgress(1, newlogline)
         End If
         Try
             'Ligout gracefully
@@ -329,7 +333,7 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' status and newlogline are one-shot hand-offs from the worker. Each is cleared after it is
+    ''' status and newlogline are one-shot hand-offs to the UI thread. Each is cleared after it is
     ''' shown, so a message is shown once even if progress is reported repeatedly.
     ''' </summary>
     Public Sub UpdateStatus()

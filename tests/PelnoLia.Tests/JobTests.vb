@@ -18,9 +18,8 @@ Public Class JobTests
 
             RunUpload(form)
 
-            ' The per-user lines pass through one shared field and may be overtaken by the next
-            ' user's; the closing lines come after the last user.
-            Assert.EndsWith(vbCrLf & "2 Users Uploaded!" & vbCrLf & "Operation Completed!", form.txtLog.Text)
+            Assert.Equal(vbCrLf & "Found the Following Users: " & vbCrLf & "(1) Added: 2001 - Kim  Lee" & vbCrLf &
+                         "(2) Added: 2002 - Ola  Berg" & vbCrLf & "2 Users Uploaded!" & vbCrLf & "Operation Completed!", form.txtLog.Text)
             Assert.Equal({"A999", "1001", "1002", "2001", "2002"}, terminal.UserIDs())
             form.Dispose()
         End Using
@@ -38,7 +37,9 @@ Public Class JobTests
             RunUpload(form)
 
             Assert.False(question.IsAlive)
-            Assert.EndsWith(vbCrLf & "3 Users Uploaded!" & vbCrLf & "Operation Completed!", form.txtLog.Text)
+            Assert.Equal(vbCrLf & "Found the Following Users: " & vbCrLf & "(1) Updated: 1001 - Anna  Smyth" & vbCrLf &
+                         "(2) Added: 2001 - Kim  Lee" & vbCrLf & "(3) Updated: 1002 - Benjamin  Jones" & vbCrLf &
+                         "3 Users Uploaded!" & vbCrLf & "Operation Completed!", form.txtLog.Text)
             Assert.Equal({"A999", "1001", "1002", "2001"}, terminal.UserIDs())
             Dim gate As BelsaNix = terminal.Client()
             Dim users As User() = gate.getUsers(gate.login("A999", "1"), New getUsersCriteria())
