@@ -94,9 +94,12 @@ Public Class Terminal
     Private Function Perform(ByVal request As XElement) As XElement
         Dim ns As XNamespace = request.Name.Namespace
         If request.Name.LocalName = "login" Then
+            ' A terminal with no users stored lets the form's default admin (A999, password 1) in,
+            ' as a new device would; otherwise the pair must match a stored administrator.
             Dim user As XElement = FindUser(Value(request, "username"))
-            If user Is Nothing OrElse Value(user, "password") <> Value(request, "password") _
-                OrElse Value(user, "adminLevel") = "PERSONALUSER" Then
+            If users.Count = 0 Then user = New XElement("user", New XElement("userID", "A999"), New XElement("password", "1"))
+            If user Is Nothing OrElse Value(user, "userID") <> Value(request, "username") _
+                OrElse Value(user, "password") <> Value(request, "password") OrElse Value(user, "adminLevel") = "PERSONALUSER" Then
                 Throw New InvalidOperationException("Invalid Username or Password")
             End If
             lastSession += 1
