@@ -3,8 +3,9 @@
 ' calls (login, logout, getUsers, getDepartments, getGroups, addUser, updateUser), on a store of
 ' departments, access groups and users that it loads from terminal.xml and keeps in memory while it
 ' runs. The search criteria of getUsers, getDepartments and getGroups are not applied: the program
-' leaves them empty, which selects all.
-'     mono TerminalStandIn.exe PORT [DATAFILE]
+' leaves them empty, which selects all. DELAY, in milliseconds, makes each answer take that long,
+' as a device's would, so that an upload can be cancelled by hand between two users.
+'     mono TerminalStandIn.exe PORT [DATAFILE [DELAY]]
 Imports System.IO
 Imports System.Net
 Imports System.Threading
@@ -14,6 +15,7 @@ Public Module Program
         Dim dataFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "terminal.xml")
         If args.Length > 1 Then dataFile = args(1)
         Dim device As New Terminal(dataFile)
+        If args.Length > 2 Then device.Delay = CInt(args(2))
         device.Start(CInt(args(0)))
         Console.WriteLine("Terminal stand-in at http://127.0.0.1:" & args(0) & "/cgi-bin/rpcrouter (Ctrl+C stops it)")
         Thread.Sleep(Timeout.Infinite)
@@ -34,6 +36,7 @@ Public Class Terminal
     Private ReadOnly sessions As New HashSet(Of Long)
     Private lastSession As Long = DateTime.Now.Ticks Mod 1000000
     Private listener As HttpListener
+    Public Delay As Integer
 
     Public Sub New(ByVal dataFile As String)
         Dim data As XElement = XElement.Load(dataFile)
@@ -75,6 +78,7 @@ Public Class Terminal
             Return
         End If
         Dim reply As XElement
+        Thread.Sleep(Delay)
         Try
             Dim request As XElement = XDocument.Load(context.Request.InputStream).Root.Element(Soap + "Body").Elements().First()
             reply = New XElement(request.Name.Namespace + (request.Name.LocalName & "Response"), Perform(request))
