@@ -37,6 +37,9 @@ Public Class Terminal
     Private lastSession As Long = DateTime.Now.Ticks Mod 1000000
     Private listener As HttpListener
     Public Delay As Integer
+    ' Tests set this to an operation's name; the stand-in then refuses that operation with a fault,
+    ' as a device whose service fails would.
+    Public FailOn As String
 
     Public Sub New(ByVal dataFile As String)
         Dim data As XElement = XElement.Load(dataFile)
@@ -53,6 +56,11 @@ Public Class Terminal
         server.IsBackground = True
         server.Start()
     End Sub
+
+    ' The sessions that were logged in and not yet logged out.
+    Public Function OpenSessions() As Integer
+        Return sessions.Count
+    End Function
 
     Public Sub [Stop]()
         listener.Close()
@@ -97,6 +105,7 @@ Public Class Terminal
     ' Returns the element that the operation's response holds; a fault is thrown with its text.
     Private Function Perform(ByVal request As XElement) As XElement
         Dim ns As XNamespace = request.Name.Namespace
+        If request.Name.LocalName = FailOn Then Throw New InvalidOperationException("Internal Server Error")
         If request.Name.LocalName = "login" Then
             ' A terminal with no users stored lets the form's default admin (A999, password 1) in,
             ' as a new device would; otherwise the pair must match a stored administrator.
