@@ -64,16 +64,18 @@ Module common
             If header Then
                 'Skip the first line
                 row = sr.ReadLine()
+                r += 1
                 ' Split is on a bare comma with no quote handling, so a comma inside a field
                 ' changes the column count.
                 c = row.Split(DEL)
-                If c(0) <> "USERID" And c(1) <> "LASTNAME" And c(2) <> "FIRSTNAME" _
-                    And c(3) <> "OTHERNAME" And c(4) <> "ADMINLEVEL" _
-                    And c(5) <> "DEPARTMENTS" And c(6) <> "ACCESS_GROUPS" _
-                    And c(7) <> "PASSWORD" And c(8) <> "CARDSN" And c(9) <> "FPSECURITYLEVEL" _
-                    And c(10) <> "STAT_ACTIVE" And c(11) <> "STAT_AUTOMATCH" And c(12) <> "STAT_FPUSER" _
-                    And c(13) <> "STAT_PASSUSER" And c(14) <> "STAT_SCUSER" Then
+                If c(0) <> "USERID" Or c(1) <> "LASTNAME" Or c(2) <> "FIRSTNAME" _
+                    Or c(3) <> "OTHERNAME" Or c(4) <> "ADMINLEVEL" _
+                    Or c(5) <> "DEPARTMENTS" Or c(6) <> "ACCESS_GROUPS" _
+                    Or c(7) <> "PASSWORD" Or c(8) <> "CARDSN" Or c(9) <> "FPSECURITYLEVEL" _
+                    Or c(10) <> "STAT_ACTIVE" Or c(11) <> "STAT_AUTOMATCH" Or c(12) <> "STAT_FPUSER" _
+                    Or c(13) <> "STAT_PASSUSER" Or c(14) <> "STAT_SCUSER" Then
                     MsgBox("Invalid Header Row.  Confirm correct format and try again!", MsgBoxStyle.Critical, "ERROR: Invalid Header Row")
+                    sr.Close()
                     Exit Function
                 End If
             End If
@@ -82,10 +84,11 @@ Module common
             Do
                 ' Read the next line in the stream
                 row = sr.ReadLine()
+                r += 1
 
-                ' If row is empty then it is the end of the file, 
-                ' so exit the loop
-                If row = Nothing Then Exit Do
+                ' An empty row is skipped. At the end of the file row is Nothing, and the loop
+                ' condition ends the loop.
+                If row = Nothing Then Continue Do
 
                 'Split the row based on the DEL string and put the 
                 ' contents of each line in c()
@@ -93,8 +96,8 @@ Module common
 
                 'CHECK FOR INCORRECT NUMBER OF COLUMNS
                 If c.GetLength(0) <> COLS Then
-                    ' r counts only rows already added, so a bad first data row is reported as Row
-                    ' 0 and skipped rows are never counted.
+                    ' r counts the file's lines read so far, header included, so it names this row's
+                    ' line.
                     Dim msgtext() As String = {"Row ", CStr(r), " contains an invalid number of columns (", c.GetLength(0).ToString, _
                         ")." & vbCrLf & vbCrLf & "Would you like to continue processing the file?"}
                     Dim msg As String = String.Concat(msgtext)
@@ -116,8 +119,7 @@ Module common
                 With user
                     'SET THE VALIDATED USERID
                     If CheckValid(c(0), INPUTTYPE.USERID) Then
-                        ' A value that fails its check leaves the field unset, and the row is
-                        ' still added.
+                        ' A value that fails its check clears c0, and the row is not added.
                         .userID = c(0)
                     Else
                         c0 = False
@@ -138,14 +140,15 @@ Module common
                     End If
 
                     'SET THE VALIDATED OTHER NAME
-                    If CheckValid(c(3), INPUTTYPE.LNAME) Then
+                    ' Other name and password may be empty, as WriteCSV writes them.
+                    If c(3) = "" OrElse CheckValid(c(3), INPUTTYPE.LNAME) Then
                         .otherName = c(3)
                     Else
                         c0 = False
                     End If
 
                     'SET THE VALIDATED PASSWORD
-                    If CheckValid(c(7), INPUTTYPE.PASSWD) Then
+                    If c(7) = "" OrElse CheckValid(c(7), INPUTTYPE.PASSWD) Then
                         .password = c(7)
                     Else
                         c0 = False
@@ -184,9 +187,8 @@ Module common
 
                 End With
 
-                users.Add(user)
+                If c0 Then users.Add(user)
                 user = Nothing
-                r += 1
             Loop Until row Is Nothing
             ReadCSV = True
 
@@ -195,7 +197,7 @@ Module common
             ReadCSV = False
         End Try
 
-        ' Also runs after the Catch; the answer-No path closes and returns earlier.
+        ' Also runs after the Catch; the answer-No and refused-header paths close and return earlier.
         sr.Close()
     End Function
 
@@ -245,7 +247,8 @@ Module common
                     valid = False
                 End If
 
-                If Not CheckValid(.otherName, INPUTTYPE.LNAME) Then
+                ' An empty or Nothing other name is allowed, as for the password below.
+                If .otherName <> Nothing AndAlso Not CheckValid(.otherName, INPUTTYPE.LNAME) Then
                     log &= j.ToString & ": " & .userID & " - Other name (" & .otherName & ") invalid!" & _
                         vbNewLine
                     valid = False
@@ -339,19 +342,20 @@ Module common
         Next
 
         sr.Close()
+        WriteCSV = True
     End Function
 
     ''' <summary>
     ''' Each length check passes when value.Length is below the limit plus one. len is used only for
-    ''' LEN, with a default of 15. A Nothing value throws on .Length.
+    ''' LEN, with a default of 15. An empty or Nothing value is invalid.
     ''' </summary>
     Public Function CheckValid(ByVal value As String, ByVal type As INPUTTYPE, _
         Optional ByVal len As Integer = 15, Optional ByVal ACTAValidChars As Boolean = True) As Boolean
         Dim bad As Boolean = False
 
         'CHECK FOR UNSET VALUES
-        If value.Length < 1 Then
-            bad = True
+        If value = "" Then
+            Return False
         Else
             Select Case type
                 Case INPUTTYPE.USERID
@@ -365,8 +369,8 @@ Module common
                         Return True
                     End If
                 Case INPUTTYPE.LNAME, INPUTTYPE.FNAME, INPUTTYPE.ONAME
-                    ' Checks run on StripInvalid's shortened copy; value is ByVal, so the caller's
-                    ' field is unchanged.
+                    ' Checks run on StripInvalid's copy, cut to one character past the limit; value is
+                    ' ByVal, so the caller's field is unchanged.
                     value = StripInvalid(value, INPUTTYPE.LNAME + 1)
                     ' CHECK FOR VALID CHARACTERS
                     If Not Regex.IsMatch(value, INVALIDCHARS) And value.Length < (INPUTTYPE.LNAME + 1) Then
@@ -383,9 +387,8 @@ Module common
         line.Replace("%", "")
         line.Replace("'", "")
         line.Replace("""", "")
-        ' Drops the last character; CheckValid only calls this for non-empty values, so Substring
-        ' gets a length of zero or more.
-        Return line.Substring(0, line.Length - 1)
+        ' Cuts the line to at most length characters.
+        Return Left(line, length)
     End Function
 
     ''' <summary>

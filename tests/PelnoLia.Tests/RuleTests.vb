@@ -8,8 +8,9 @@ Public Class RuleTests
     Private Const Anna As String = "1001,Smith,Anna,M,0,Office,Office/Staff,1234,700123,2,True,false,,TRUE,yes"
 
     <Fact>
-    Public Sub ReadCSVSetsEachColumnAndLeavesAnInvalidValueUnset()
-        Dim users As BelsaNixUsers = Read(True, Header, Anna, "1002,Jones,Ben,,1,,,12345678901,,3,False,True,True,False,False")
+    Public Sub ReadCSVSetsEachColumnReadsOnPastABlankLineAndSkipsARowWithAnInvalidValue()
+        Dim users As BelsaNixUsers = Read(True, Header, Anna, "1003,O'Hara,Eva,,1,,,,,3,False,True,True,False,False", "",
+                                          "1002,Jones,Ben,,1,,,,,3,False,True,True,False,False")
 
         Assert.Equal(2, users.Count)
         Dim first As User = users(0)
@@ -20,7 +21,8 @@ Public Class RuleTests
         ' A blank or unparsable flag stays False.
         Assert.Equal({True, False, False, True, False},
                      {first.status.active, first.status.autoMatch, first.status.fingerprint, first.status.password, first.status.smartCard})
-        Assert.Null(users(1).password)
+        ' Other name and password may be left empty.
+        Assert.Equal({"1002", "", ""}, {users(1).userID, users(1).otherName, users(1).password})
         Assert.Equal(AdminLevel.NETWORKADMIN, users(1).adminLevel)
     End Sub
 
@@ -42,13 +44,16 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub ReadCSVRefusesDataInPlaceOfTheHeaderRow()
+    Public Sub ReadCSVRefusesAHeaderRowWithAnyWrongName()
         Dim users As New BelsaNixUsers
         Dim log As String = ""
         Dim file As String = CsvFile(Anna, Anna)
 
         Answer("ERROR: Invalid Header Row", DialogResult.OK)
         Assert.False(ReadCSV(users, file, log, True))
+        Assert.Equal(0, users.Count)
+        Answer("ERROR: Invalid Header Row", DialogResult.OK)
+        Assert.False(ReadCSV(users, CsvFile(Header.Replace("LASTNAME", "SURNAME"), Anna), log, True))
         Assert.Equal(0, users.Count)
 
         Assert.True(ReadCSV(users, file, log, False))
@@ -57,6 +62,9 @@ Public Class RuleTests
 
     <Fact>
     Public Sub CheckValidAppliesEachInputTypesCharactersAndLength()
+        Assert.False(CheckValid("", INPUTTYPE.USERID))
+        Assert.False(CheckValid("", INPUTTYPE.PASSWD))
+        Assert.False(CheckValid(Nothing, INPUTTYPE.LNAME))
         Assert.True(CheckValid("A999", INPUTTYPE.USERID))
         Assert.True(CheckValid("1234567890123456", INPUTTYPE.USERID))
         Assert.False(CheckValid("12345678901234567", INPUTTYPE.USERID))
@@ -70,9 +78,9 @@ Public Class RuleTests
         Assert.False(CheckValid("O'Neil", INPUTTYPE.FNAME))
         Assert.False(CheckValid("Sm%th", INPUTTYPE.ONAME))
         Assert.False(CheckValid("Say ""Hi""", INPUTTYPE.LNAME))
-        ' The name is checked without its last character.
-        Assert.True(CheckValid(New String("x"c, 21), INPUTTYPE.LNAME))
-        Assert.False(CheckValid(New String("x"c, 22), INPUTTYPE.LNAME))
+        Assert.False(CheckValid("Smith'", INPUTTYPE.LNAME))
+        Assert.True(CheckValid(New String("x"c, 20), INPUTTYPE.LNAME))
+        Assert.False(CheckValid(New String("x"c, 21), INPUTTYPE.LNAME))
 
         Assert.True(CheckValid("abc", INPUTTYPE.LEN, 4))
         Assert.False(CheckValid("abcd", INPUTTYPE.LEN, 4))
@@ -90,7 +98,7 @@ Public Class RuleTests
         Dim file As String = Path.GetTempFileName()
         Dim log As String = ""
 
-        WriteCSV(users, depts, groups, file, log, False)
+        Assert.True(WriteCSV(users, depts, groups, file, log, False))
 
         Assert.Equal({"1001,Smith,Anna,,0,Office | Warehouse,Warehouse/Day Shift | Office/Staff,,,0,True,False,False,False,False",
                       "1004,Berg,Anna,,0,,,,,0,True,False,False,False,False"}, IO.File.ReadAllLines(file))
