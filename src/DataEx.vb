@@ -10,7 +10,7 @@ Public Class DataEx
     Public Sub UsersUp()
 
         Dim BelsaNixGate As New BelsaNix
-        Dim UsersAdded As Integer
+        Dim UsersAdded, UsersUploaded As Integer
         Dim ActReturn As common.ACTION
         Dim SessionString, Message, StatusMessage As String
         Dim UsersActReturn As common.ACTION = common.ACTION.UNDECLARED
@@ -32,9 +32,11 @@ Public Class DataEx
             UsersAdded += 1
             StatusMessage = "Adding Users (" & UsersAdded.ToString & "/" & Users.Count.ToString & ")"
             RaiseEvent UpLogs("", StatusMessage)
+            Message = ""
             Try
                 BelsaNixGate.addUser(CLng(SessionString), CurrentUser)
                 Message = "(" & UsersAdded.ToString & ") Added: " & CurrentUser.userID.ToString & " - " & CurrentUser.firstName & "  " & CurrentUser.lastName & (ControlChars.NewLine)
+                UsersUploaded += 1
             Catch ex2 As Exception
                 If ex2.Message = "ID already exist" Then
                     If UsersActReturn = common.ACTION.UNDECLARED Then
@@ -45,8 +47,13 @@ Public Class DataEx
                         End If
                     End If
                     If UsersActReturn = common.ACTION.DONOTIGNORE Then
-                        BelsaNixGate.updateUser(CLng(SessionString), CurrentUser.userID.Trim, CurrentUser)
-                        Message = "(" & UsersAdded.ToString & ") Updated: " & CurrentUser.userID & " - " & CurrentUser.firstName & "  " & CurrentUser.lastName & (ControlChars.NewLine)
+                        Try
+                            BelsaNixGate.updateUser(CLng(SessionString), CurrentUser.userID.Trim, CurrentUser)
+                            Message = "(" & UsersAdded.ToString & ") Updated: " & CurrentUser.userID & " - " & CurrentUser.firstName & "  " & CurrentUser.lastName & (ControlChars.NewLine)
+                            UsersUploaded += 1
+                        Catch ex4 As Exception
+                            MsgBox("Error: " & ex4.Message, MsgBoxStyle.Critical, "UPDATE USER ERROR")
+                        End Try
                     End If
                 Else
                     If ActReturn <> common.ACTION.IGNORE Then
@@ -61,7 +68,7 @@ Public Class DataEx
             RaiseEvent UpLogs(Message, StatusMessage)
         Next
         StatusMessage = ""
-        Message = UsersAdded.ToString & " Users Uploaded!" & (ControlChars.NewLine)
+        Message = UsersUploaded.ToString & " Users Uploaded!" & (ControlChars.NewLine)
         RaiseEvent UpLogs(Message, StatusMessage)
         Try
             BelsaNixGate.logout(CLng(SessionString))

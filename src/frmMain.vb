@@ -12,11 +12,11 @@ Public Class frmMain
         If worker.CancellationPending Then e.Cancel = True
     End Sub
     ''' <summary>
-    ''' Runs on the UI thread, so the shared status field and the log line that comes with the
-    ''' report are shown here rather than from the worker.
+    ''' Runs on the UI thread, so the status or the log line that comes with the report is shown
+    ''' here rather than from the worker. A status comes as a one-element array, a log line as text.
     ''' </summary>
     Private Sub BackgroundWorkerUp_ProgressChanged(ByVal sender As Object, ByVal e As ProgressChangedEventArgs) Handles BackgroundWorkerUp.ProgressChanged
-        newlogline = CStr(e.UserState)
+        If TypeOf e.UserState Is String() Then status = e.UserState(0) Else newlogline = CStr(e.UserState)
         UpdateStatus()
         ProgressBar.Visible = True
         If e.ProgressPercentage >= 1 & e.ProgressPercentage <= 100 Then
@@ -27,7 +27,10 @@ Public Class frmMain
     ''' Restores the controls that btnUsersUp_Click disabled before starting the worker.
     ''' </summary>
     Private Sub BackgroundWorkerUp_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BackgroundWorkerUp.RunWorkerCompleted
-        If e.Cancelled Then
+        If Not e.Error Is Nothing Then
+            newlogline = "Error: " & e.Error.Message
+            status = "Operation Failed"
+        ElseIf e.Cancelled Then
             newlogline = "Operation Cancelled by User!"
             status = "Operation Cancelled"
         Else
@@ -51,17 +54,20 @@ Public Class frmMain
         Dim erroring As ACTION = ACTION.UNDECLARED
         Dim NewSessionID As String = ""
         Dim percentcomplete As Integer
-        ' Each log line travels with its own progress report. A line left in the shared field
-        ' could be overwritten by the next one before the UI thread had shown it.
+        ' Each log line and status travels with its own progress report. A value left in the
+        ' shared field could be overwritten by the next one before the UI thread had shown it.
         Dim newlogline As String
+        Dim status As String
         'Create a new instance of BelsaNix
         Dim myAtekDB As New BelsaNixWSDL.BelsaNix()
-        myAtekDB.Url = "http://" & txtIP.Text.Trim & "/cgi-bin/rpcrouter"
+        ' This runs on the worker's thread, so the text boxes are read on the UI thread.
+        myAtekDB.Url = "http://" & Invoke(New Func(Of String)(Function() txtIP.Text.Trim)) & "/cgi-bin/rpcrouter"
         Try 'Attempt to get the sessionID
-            NewSessionID = myAtekDB.login(txtUserID.Text.Trim, txtPasswd.Text.Trim)
+            NewSessionID = myAtekDB.login(Invoke(New Func(Of String)(Function() txtUserID.Text.Trim)), Invoke(New Func(Of String)(Function() txtPasswd.Text.Trim)))
         Catch ex As Exception
             MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "LOGIN ERROR")
-            Exit Sub
+            ' Rethrown, so RunWorkerCompleted reports the failure rather than a completed upload.
+            Throw
         End Try
         newlogline = "Found the Following Users: "
         workerlink.ReportProgress(1, newlogline)
@@ -80,7 +86,7 @@ Public Class frmMain
             ' already in progress.
             If workerlink.CancellationPending Then Exit For
             status = "Adding Users (" & normalstep.ToString & "/" & csvusers.Count.ToString & ")"
-            workerlink.ReportProgress(percentcomplete)
+            workerlink.ReportProgress(percentcomplete, New String() {status})
             Try
                 'Add the user to the BelsaNix
                 myAtekDB.addUser(NewSessionID, usr)
@@ -104,10 +110,14 @@ Public Class frmMain
                         End If
                     End If
                     If existing = ACTION.DONOTIGNORE Then 'Update the user
-                        myAtekDB.updateUser(NewSessionID, usr.userID.Trim, usr)
-                        newlogline = "(" & normalstep.ToString & ") Updated: " & usr.userID & " - " & usr.firstName & "  " & usr.lastName
-                        workerlink.ReportProgress(percentcomplete, newlogline)
-                        normalstep += 1
+                        Try
+                            myAtekDB.updateUser(NewSessionID, usr.userID.Trim, usr)
+                            newlogline = "(" & normalstep.ToString & ") Updated: " & usr.userID & " - " & usr.firstName & "  " & usr.lastName
+                            workerlink.ReportProgress(percentcomplete, newlogline)
+                            normalstep += 1
+                        Catch ex2 As Exception
+                            MsgBox("Error: " & ex2.Message, MsgBoxStyle.Critical, "UPDATE USER ERROR")
+                        End Try
                     End If
                 Else 'Some other error occured...
                     ' After the user answers No, later non-duplicate errors are skipped without
@@ -121,8 +131,7 @@ Public Class frmMain
                     End If
                 End If
             End Try
-            ' An empty string counts as Nothing in UpdateStatus, so this only clears the field and
-            ' never shows an empty status.
+            ' Only clears this user's status; a status is shown through its own report.
             status = ""
         Next
         ' normalstep starts at 1, so normalstep - 1 is the number of users added or updated.
@@ -172,100 +181,106 @@ Public Class frmMain
             Exit Function
         End Try
 
-        ' This is step 2: Get Users
-        myCriteria = New BelsaNixWSDL.getUsersCriteria()
+        ' A failed web-service call ends the download with its message; the session is still
+        ' logged out below.
+        Try
+            ' This is step 2: Get Users
+            myCriteria = New BelsaNixWSDL.getUsersCriteria()
 
-        StatusBar.Text = "Downloading Users.  Please wait..."
-        myUsers = myAtekDB.getUsers(NewSessionID, myCriteria) ' Get the users
-        StatusBar.Text = ""
-        ' A Nothing user list stops the download after logging out. Missing departments or groups
-        ' only warn and continue.
-        If myUsers Is Nothing Then
-            MsgBox("No Users Found.  Aborting...", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "No Users Found")
-            myAtekDB.logout(NewSessionID)
-            Exit Function
-        End If
-        ' normalstep is incremented before each line is printed, so normalstep - 1 afterwards
-        ' equals the number of entries listed.
-        normalstep = 1 ' initialize Step counter
-        txtLog.Text = txtLog.Text & "Found the Following Users: " & vbCrLf
-        For Each usr As BelsaNixWSDL.User In myUsers ' Display the user id's for every user returned.
-            normalstep += 1
-            txtLog.Text = txtLog.Text & normalstep & " - " & usr.userID & "  " & usr.firstName & "  " & usr.lastName & vbCrLf
-
-        Next
-        txtLog.Text = txtLog.Text & (normalstep - 1).ToString & " Users Downloaded!" & vbCrLf
-
-        ' This is step 3: Get Departments
-        StatusBar.Text = "Downloading Access Groups.  Please wait..."
-        myDepartments = myAtekDB.getDepartments(NewSessionID, 0, False) 'Get departments
-        StatusBar.Text = ""
-        If myDepartments Is Nothing Then
-            MsgBox("No Departments Found.  Proceeding...", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "No Departments Found")
-        End If
-        normalstep = 1 ' initialize Step counter
-        txtLog.Text = txtLog.Text & "Found the Following Departments: " & vbCrLf
-        If Not myDepartments Is Nothing Then
-            For Each dept As BelsaNixWSDL.Department In myDepartments 'Loop through departments and add to a log
-                normalstep += 1
-                txtLog.Text = txtLog.Text & normalstep & " - " & dept.departmentID & ": " & dept.departmentName & vbCrLf
-            Next
-        End If
-
-        ' This is step 4: Get Access Groups
-        myGroupCriteria = New BelsaNixWSDL.getGroupsCriteria
-        StatusBar.Text = "Downloading Access Groups.  Please wait..."
-        myGroups = myAtekDB.getGroups(NewSessionID, myGroupCriteria) ' Get the groups
-        StatusBar.Text = ""
-        If myGroups Is Nothing Then
-            MsgBox("No Access Groups Found.  Proceeding...", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "No Access Groups Found")
-        End If
-        normalstep = 1
-        GroupName = ""
-        GroupID = 0
-        txtLog.Text = txtLog.Text & "Found the Following Access Groups: " & vbCrLf
-        ' Each group's department name comes from myDepartments, so groups are listed only when
-        ' departments were returned.
-        If Not myGroups Is Nothing AndAlso Not myDepartments Is Nothing Then
-            For Each grou In myGroups ' Display the group ID for every group returned
-                normalstep += 1
-                GroupName = ""
-                GroupID = 0
-                ' GroupID is used here as an index into myDepartments, not as a group ID. Every
-                ' group's departmentID must appear in myDepartments for this search to stop inside
-                ' the array.
-                Do Until (grou.departmentID = myDepartments(GroupID).departmentID)
-                    GroupID += 1
-                Loop
-                txtLog.Text = txtLog.Text & normalstep & " - " & grou.groupID & ": " & grou.groupName & " (" & myDepartments(GroupID).departmentName & ")" & vbCrLf
-            Next
-        End If
-
-        ' Now open the file dialog window to create the csv file.
-        With SaveDialogBox
-            .Title = "Save User Data"
-            .Filter = "Comma Seperated Values (*.csv)|*.csv"
-            ' If the dialog is cancelled, nothing is saved, but the session is still logged out
-            ' below.
-            If .ShowDialog = Windows.Forms.DialogResult.OK Then
-                CSVString = ""
-                Try
-                    If chkHeader.Checked Then ' set the header checkbox value
-                        HeaderFlag = True
-                    Else
-                        HeaderFlag = False
-                    End If
-                    txtLog.Text = txtLog.Text & "Processing CSV File..." & vbCrLf
-                    WriteCSV(myUsers, myDepartments, myGroups, SaveDialogBox.FileName, CSVString, HeaderFlag) 'Try to save the csv file 
-                Catch ex As Exception
-                    MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "CSV ERROR")
-                End Try
-                ' Appended after the Try block, so whatever CSVString holds is logged even when
-                ' WriteCSV throws.
-                txtLog.Text = txtLog.Text & CSVString
+            StatusBar.Text = "Downloading Users.  Please wait..."
+            myUsers = myAtekDB.getUsers(NewSessionID, myCriteria) ' Get the users
+            StatusBar.Text = ""
+            ' A Nothing user list stops the download after logging out. Missing departments or groups
+            ' only warn and continue.
+            If myUsers Is Nothing Then
+                MsgBox("No Users Found.  Aborting...", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "No Users Found")
+                myAtekDB.logout(NewSessionID)
+                Exit Function
             End If
-            .Dispose()
-        End With
+            ' normalstep is incremented after each line is printed, so normalstep - 1 afterwards
+            ' equals the number of entries listed.
+            normalstep = 1 ' initialize Step counter
+            txtLog.Text = txtLog.Text & "Found the Following Users: " & vbCrLf
+            For Each usr As BelsaNixWSDL.User In myUsers ' Display the user id's for every user returned.
+                txtLog.Text = txtLog.Text & normalstep & " - " & usr.userID & "  " & usr.firstName & "  " & usr.lastName & vbCrLf
+                normalstep += 1
+
+            Next
+            txtLog.Text = txtLog.Text & (normalstep - 1).ToString & " Users Downloaded!" & vbCrLf
+
+            ' This is step 3: Get Departments
+            StatusBar.Text = "Downloading Access Groups.  Please wait..."
+            myDepartments = myAtekDB.getDepartments(NewSessionID, 0, False) 'Get departments
+            StatusBar.Text = ""
+            If myDepartments Is Nothing Then
+                MsgBox("No Departments Found.  Proceeding...", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "No Departments Found")
+            End If
+            normalstep = 1 ' initialize Step counter
+            txtLog.Text = txtLog.Text & "Found the Following Departments: " & vbCrLf
+            If Not myDepartments Is Nothing Then
+                For Each dept As BelsaNixWSDL.Department In myDepartments 'Loop through departments and add to a log
+                    txtLog.Text = txtLog.Text & normalstep & " - " & dept.departmentID & ": " & dept.departmentName & vbCrLf
+                    normalstep += 1
+                Next
+            End If
+
+            ' This is step 4: Get Access Groups
+            myGroupCriteria = New BelsaNixWSDL.getGroupsCriteria
+            StatusBar.Text = "Downloading Access Groups.  Please wait..."
+            myGroups = myAtekDB.getGroups(NewSessionID, myGroupCriteria) ' Get the groups
+            StatusBar.Text = ""
+            If myGroups Is Nothing Then
+                MsgBox("No Access Groups Found.  Proceeding...", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "No Access Groups Found")
+            End If
+            normalstep = 1
+            GroupName = ""
+            GroupID = 0
+            txtLog.Text = txtLog.Text & "Found the Following Access Groups: " & vbCrLf
+            ' Each group's department name comes from myDepartments, so groups are listed only when
+            ' departments were returned.
+            If Not myGroups Is Nothing AndAlso Not myDepartments Is Nothing Then
+                For Each grou In myGroups ' Display the group ID for every group returned
+                    GroupName = ""
+                    GroupID = 0
+                    ' GroupID is used here as an index into myDepartments, not as a group ID. The search
+                    ' stops at the array's end when the group's departmentID is not in myDepartments.
+                    Do Until GroupID = myDepartments.Length OrElse (grou.departmentID = myDepartments(GroupID).departmentID)
+                        GroupID += 1
+                    Loop
+                    txtLog.Text = txtLog.Text & normalstep & " - " & grou.groupID & ": " & grou.groupName & " (" & If(GroupID < myDepartments.Length, myDepartments(GroupID).departmentName, "Invalid Department") & ")" & vbCrLf
+                    normalstep += 1
+                Next
+            End If
+
+            ' Now open the file dialog window to create the csv file.
+            With SaveDialogBox
+                .Title = "Save User Data"
+                .Filter = "Comma Seperated Values (*.csv)|*.csv"
+                ' If the dialog is cancelled, nothing is saved, but the session is still logged out
+                ' below.
+                If .ShowDialog = Windows.Forms.DialogResult.OK Then
+                    CSVString = ""
+                    Try
+                        If chkHeader.Checked Then ' set the header checkbox value
+                            HeaderFlag = True
+                        Else
+                            HeaderFlag = False
+                        End If
+                        txtLog.Text = txtLog.Text & "Processing CSV File..." & vbCrLf
+                        WriteCSV(myUsers, myDepartments, myGroups, SaveDialogBox.FileName, CSVString, HeaderFlag) 'Try to save the csv file 
+                    Catch ex As Exception
+                        MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "CSV ERROR")
+                    End Try
+                    ' Appended after the Try block, so whatever CSVString holds is logged even when
+                    ' WriteCSV throws.
+                    txtLog.Text = txtLog.Text & CSVString
+                End If
+                .Dispose()
+            End With
+        Catch ex As Exception
+            StatusBar.Text = ""
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "DOWNLOAD ERROR")
+        End Try
 
         ' Finally, logout.
         Try

@@ -9,21 +9,21 @@ Imports Xunit
 
 ''' <summary>
 ''' The terminal's stand-in from stubs/, started on a free loopback port with the data file that
-''' ships beside it; each one has a fresh store.
+''' ships beside it, or with another; each one has a fresh store.
 ''' </summary>
 Friend Class StandIn
     Implements IDisposable
 
     Public ReadOnly Host As String
-    Private ReadOnly device As TerminalStandIn.Terminal
+    Public ReadOnly Device As TerminalStandIn.Terminal
 
-    Public Sub New()
+    Public Sub New(Optional ByVal dataFile As String = "terminal.xml")
         Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         probe.Start()
         Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
         probe.Stop()
-        device = New TerminalStandIn.Terminal(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "terminal.xml"))
-        device.Start(port)
+        Device = New TerminalStandIn.Terminal(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, dataFile))
+        Device.Start(port)
         Host = "127.0.0.1:" & port
     End Sub
 
@@ -43,7 +43,7 @@ Friend Class StandIn
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        device.Stop()
+        Device.Stop()
     End Sub
 End Class
 
@@ -90,17 +90,18 @@ Friend Module Helpers
     End Function
 
     ''' <summary>
-    ''' Runs frmMain's BackgroundWorker as btnUsersUp_Click starts it, with a Windows Forms
-    ''' synchronization context on this thread, and pumps messages until RunWorkerCompleted logged.
+    ''' Runs frmMain's BackgroundWorker as btnUsersUp_Click starts it on the shown form, with a Windows
+    ''' Forms synchronization context on this thread, and pumps messages until RunWorkerCompleted ran.
     ''' </summary>
     Public Sub RunUpload(ByVal form As frmMain, Optional ByVal cancel As Boolean = False)
         Dim previous As SynchronizationContext = SynchronizationContext.Current
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Try
+            form.Show()
             form.BackgroundWorkerUp.RunWorkerAsync()
             If cancel Then form.btnCancelUp.PerformClick()
             Dim deadline As Date = Now.AddSeconds(60)
-            Do Until form.txtLog.Text.Contains("Operation C")
+            Do While form.BackgroundWorkerUp.IsBusy
                 If Now > deadline Then Throw New TimeoutException(form.txtLog.Text)
                 Application.DoEvents()
                 Thread.Sleep(10)

@@ -15,12 +15,55 @@ Public Class JobTests
             Dim form As New frmMain()
             form.txtIP.Text = terminal.Host
             csvusers = Read(True, Header, Kim, Ola)
+            Dim shown As New List(Of String)
+            AddHandler form.StatusBar.TextChanged, Sub() shown.Add(form.StatusBar.Text)
 
             RunUpload(form)
 
             Assert.Equal(vbCrLf & "Found the Following Users: " & vbCrLf & "(1) Added: 2001 - Kim  Lee" & vbCrLf &
                          "(2) Added: 2002 - Ola  Berg" & vbCrLf & "2 Users Uploaded!" & vbCrLf & "Operation Completed!", form.txtLog.Text)
+            Assert.Equal({"Adding Users (1/2)", "Adding Users (2/2)", "Completed!"}, shown)
             Assert.Equal({"A999", "1001", "1002", "2001", "2002"}, terminal.UserIDs())
+            form.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UploadThatCannotLogInEndsInItsErrorAndNotInCompleted()
+        Using terminal As New StandIn()
+            Dim form As New frmMain()
+            form.txtIP.Text = terminal.Host
+            form.txtPasswd.Text = "9"
+            csvusers = Read(True, Header, Kim)
+            Dim box As Thread = Answer("LOGIN ERROR", DialogResult.OK)
+
+            RunUpload(form)
+
+            Assert.False(box.IsAlive)
+            Assert.Equal(vbCrLf & "Error: Invalid Username or Password", form.txtLog.Text)
+            Assert.Equal("Operation Failed", form.StatusBar.Text)
+            Assert.True(form.btnUsersUp.Enabled)
+            form.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UploadShowsAFailedUpdateAndGoesOnToTheNextUserAndTheLogout()
+        Using terminal As New StandIn()
+            terminal.Device.FailOn = "updateUser"
+            Dim form As New frmMain()
+            form.txtIP.Text = terminal.Host
+            csvusers = Read(True, Header, "1001,Smyth,Anna,,0,,,1234,700123,2,True,True,False,True,True", Kim)
+            Answer("Existing Users", DialogResult.Yes)
+            Dim box As Thread = Answer("UPDATE USER ERROR", DialogResult.OK)
+
+            RunUpload(form)
+
+            Assert.False(box.IsAlive)
+            Assert.Equal(vbCrLf & "Found the Following Users: " & vbCrLf & "(1) Added: 2001 - Kim  Lee" & vbCrLf &
+                         "1 Users Uploaded!" & vbCrLf & "Operation Completed!", form.txtLog.Text)
+            Assert.Equal({"A999", "1001", "1002", "2001"}, terminal.UserIDs())
+            Assert.Equal(0, terminal.Device.OpenSessions())
             form.Dispose()
         End Using
     End Sub
@@ -95,13 +138,8 @@ Public Class JobTests
     <Fact>
     Public Sub DataExUploadsItsUsersAndHandsOnEveryLineThroughUpLogs()
         Using terminal As New StandIn()
-            Dim exchange As New DataEx()
-            exchange.Users = Read(True, Header, Kim, Ola)
-            exchange.IP = terminal.Host
-            exchange.User = "A999"
-            exchange.Passwd = "1"
             Dim lines As New List(Of String)
-            AddHandler exchange.UpLogs, Sub(line, status) If line <> "" Then lines.Add(line)
+            Dim exchange As DataEx = NewExchange(terminal, lines, Kim, Ola)
 
             exchange.UsersUp()
 
@@ -110,6 +148,78 @@ Public Class JobTests
             Assert.Equal({"A999", "1001", "1002", "2001", "2002"}, terminal.UserIDs())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DownloadListsAGroupWithoutItsDepartmentAndLogsOutAfterAFailedCall()
+        Dim data As XElement = XElement.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "terminal.xml"))
+        data.Element("groups").Add(<group><groupID>40</groupID><groupName>Visitors</groupName><departmentID>9</departmentID></group>)
+        Dim dataFile As String = Path.GetTempFileName()
+        data.Save(dataFile)
+        Using terminal As New StandIn(dataFile)
+            Dim form As New frmMain()
+            form.Show()
+            form.txtIP.Text = terminal.Host
+            Answer("Save User Data", DialogResult.Cancel)
+
+            form.btnUsersDown.PerformClick()
+
+            Assert.Equal("Found the Following Users: " & vbCrLf & "1 - A999  Terminal  Admin" & vbCrLf & "2 - 1001  Anna  Smith" & vbCrLf &
+                         "3 - 1002  Ben  Jones" & vbCrLf & "3 Users Downloaded!" & vbCrLf & "Found the Following Departments: " & vbCrLf &
+                         "1 - 1: Office" & vbCrLf & "2 - 2: Warehouse" & vbCrLf & "3 - 3: Security" & vbCrLf &
+                         "Found the Following Access Groups: " & vbCrLf & "1 - 10: Staff (Office)" & vbCrLf & "2 - 20: Day Shift (Warehouse)" & vbCrLf &
+                         "3 - 30: Night Shift (Security)" & vbCrLf & "4 - 40: Visitors (Invalid Department)" & vbCrLf, form.txtLog.Text)
+            Assert.Equal(0, terminal.Device.OpenSessions())
+
+            form.txtLog.Text = ""
+            terminal.Device.FailOn = "getDepartments"
+            Dim box As Thread = Answer("DOWNLOAD ERROR", DialogResult.OK)
+
+            form.btnUsersDown.PerformClick()
+
+            Assert.False(box.IsAlive)
+            Assert.EndsWith(vbCrLf & "3 Users Downloaded!" & vbCrLf, form.txtLog.Text)
+            Assert.Equal("", form.StatusBar.Text)
+            Assert.Equal(0, terminal.Device.OpenSessions())
+            form.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DataExLogsNoLineForADeclinedUpdateAndGoesOnPastAFailedOne()
+        Using terminal As New StandIn()
+            Dim lines As New List(Of String)
+            Dim exchange As DataEx = NewExchange(terminal, lines, Kim, "1001,Smyth,Anna,,0,,,1234,700123,2,True,True,False,True,True", Ola)
+            Answer("Existing Users", DialogResult.No)
+
+            exchange.UsersUp()
+
+            Assert.Equal({"Found the Following Users: " & vbCrLf, "(1) Added: 2001 - Kim  Lee" & vbCrLf,
+                          "(3) Added: 2002 - Ola  Berg" & vbCrLf, "2 Users Uploaded!" & vbCrLf}, lines)
+
+            lines.Clear()
+            terminal.Device.FailOn = "updateUser"
+            exchange = NewExchange(terminal, lines, "1001,Smyth,Anna,,0,,,1234,700123,2,True,True,False,True,True",
+                                "2003,Dahl,Eva,,0,,,77,800003,2,True,False,False,True,False")
+            Answer("Existing Users", DialogResult.Yes)
+            Dim box As Thread = Answer("UPDATE USER ERROR", DialogResult.OK)
+
+            exchange.UsersUp()
+
+            Assert.False(box.IsAlive)
+            Assert.Equal({"Found the Following Users: " & vbCrLf, "(2) Added: 2003 - Eva  Dahl" & vbCrLf, "1 Users Uploaded!" & vbCrLf}, lines)
+            Assert.Equal(0, terminal.Device.OpenSessions())
+        End Using
+    End Sub
+
+    Private Shared Function NewExchange(ByVal terminal As StandIn, ByVal lines As List(Of String), ParamArray rows() As String) As DataEx
+        Dim result As New DataEx()
+        result.Users = Read(True, {Header}.Concat(rows).ToArray())
+        result.IP = terminal.Host
+        result.User = "A999"
+        result.Passwd = "1"
+        AddHandler result.UpLogs, Sub(line, status) If line <> "" Then lines.Add(line)
+        Return result
+    End Function
 
     <Fact>
     Public Sub LoginAsyncRaisesLoginCompletedWithTheSessionID()
