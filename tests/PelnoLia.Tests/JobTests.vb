@@ -8,6 +8,8 @@ Imports Xunit
 Public Class JobTests
     Private Const Kim As String = "2001,Lee,Kim,,0,,,55,800001,2,True,False,False,True,False"
     Private Const Ola As String = "2002,Berg,Ola,J,1,,,66,800002,3,True,True,False,False,False"
+    ' User 1001, whom the stand-in already holds, with the last name changed.
+    Private Const Anna As String = "1001,Smyth,Anna,,0,,,1234,700123,2,True,True,False,True,True"
 
     <Fact>
     Public Sub UploadAddsEachUserThatReadCSVReadThroughTheWorker()
@@ -53,7 +55,7 @@ Public Class JobTests
             terminal.Device.FailOn = "updateUser"
             Dim form As New frmMain()
             form.txtIP.Text = terminal.Host
-            csvusers = Read(True, Header, "1001,Smyth,Anna,,0,,,1234,700123,2,True,True,False,True,True", Kim)
+            csvusers = Read(True, Header, Anna, Kim)
             Answer("Existing Users", DialogResult.Yes)
             Dim box As Thread = Answer("UPDATE USER ERROR", DialogResult.OK)
 
@@ -73,7 +75,7 @@ Public Class JobTests
         Using terminal As New StandIn()
             Dim form As New frmMain()
             form.txtIP.Text = terminal.Host
-            csvusers = Read(True, Header, "1001,Smyth,Anna,,0,,,1234,700123,2,True,True,False,True,True", Kim,
+            csvusers = Read(True, Header, Anna, Kim,
                             "1002,Jones,Benjamin,,0,,,,700456,3,False,False,True,False,False")
             Dim question As Thread = Answer("Existing Users", DialogResult.Yes)
 
@@ -188,7 +190,7 @@ Public Class JobTests
     Public Sub DataExLogsNoLineForADeclinedUpdateAndGoesOnPastAFailedOne()
         Using terminal As New StandIn()
             Dim lines As New List(Of String)
-            Dim exchange As DataEx = NewExchange(terminal, lines, Kim, "1001,Smyth,Anna,,0,,,1234,700123,2,True,True,False,True,True", Ola)
+            Dim exchange As DataEx = NewExchange(terminal, lines, Kim, Anna, Ola)
             Answer("Existing Users", DialogResult.No)
 
             exchange.UsersUp()
@@ -198,8 +200,7 @@ Public Class JobTests
 
             lines.Clear()
             terminal.Device.FailOn = "updateUser"
-            exchange = NewExchange(terminal, lines, "1001,Smyth,Anna,,0,,,1234,700123,2,True,True,False,True,True",
-                                "2003,Dahl,Eva,,0,,,77,800003,2,True,False,False,True,False")
+            exchange = NewExchange(terminal, lines, Anna, "2003,Dahl,Eva,,0,,,77,800003,2,True,False,False,True,False")
             Answer("Existing Users", DialogResult.Yes)
             Dim box As Thread = Answer("UPDATE USER ERROR", DialogResult.OK)
 
