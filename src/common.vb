@@ -56,7 +56,7 @@ Module common
         Dim r As Integer = 0
         Dim row As String
         Dim c() As String
-        Dim c0 As Boolean
+        Dim valid As Boolean
 
         'Try reading the file
         Try
@@ -113,45 +113,45 @@ Module common
 
                 'INITIALIZE A NEW USER DATA OBJECT
                 Dim user As New BelsaNixWSDL.User
-                c0 = True
+                valid = True
 
                 'SET THE USER INFO
                 With user
                     'SET THE VALIDATED USERID
                     If CheckValid(c(0), INPUTTYPE.USERID) Then
-                        ' A value that fails its check clears c0, and the row is not added.
+                        ' A value that fails its check clears valid, and the row is not added.
                         .userID = c(0)
                     Else
-                        c0 = False
+                        valid = False
                     End If
 
                     'SET THE VALIDATED LAST NAME
                     If CheckValid(c(1), INPUTTYPE.LNAME) Then
                         .lastName = c(1)
                     Else
-                        c0 = False
+                        valid = False
                     End If
 
                     'SET THE VALIDATED FIRST NAME
-                    If CheckValid(c(2), INPUTTYPE.LNAME) Then
+                    If CheckValid(c(2), INPUTTYPE.FNAME) Then
                         .firstName = c(2)
                     Else
-                        c0 = False
+                        valid = False
                     End If
 
                     'SET THE VALIDATED OTHER NAME
                     ' Other name and password may be empty, as WriteCSV writes them.
-                    If c(3) = "" OrElse CheckValid(c(3), INPUTTYPE.LNAME) Then
+                    If c(3) = "" OrElse CheckValid(c(3), INPUTTYPE.ONAME) Then
                         .otherName = c(3)
                     Else
-                        c0 = False
+                        valid = False
                     End If
 
                     'SET THE VALIDATED PASSWORD
                     If c(7) = "" OrElse CheckValid(c(7), INPUTTYPE.PASSWD) Then
                         .password = c(7)
                     Else
-                        c0 = False
+                        valid = False
                     End If
 
                     ' CInt throws on a non-numeric value, which ends the whole read in the Catch;
@@ -187,7 +187,7 @@ Module common
 
                 End With
 
-                If c0 Then users.Add(user)
+                If valid Then users.Add(user)
                 user = Nothing
             Loop Until row Is Nothing
             ReadCSV = True
@@ -205,11 +205,11 @@ Module common
         ByRef oAGs() As BelsaNixWSDL.Group, ByVal file As String, ByRef log As String, _
         ByVal header As Boolean) As Boolean
         ' The StreamWriter constructor replaces any existing file at this path.
-        Dim sr As New StreamWriter(file)
+        Dim sw As New StreamWriter(file)
 
         If header Then
             ' Column order must match the positions ReadCSV reads.
-            sr.WriteLine("USERID,LASTNAME,FIRSTNAME,OTHERNAME,ADMINLEVEL,DEPARTMENTS,ACCESS_GROUPS,PASSWORD," & _
+            sw.WriteLine("USERID,LASTNAME,FIRSTNAME,OTHERNAME,ADMINLEVEL,DEPARTMENTS,ACCESS_GROUPS,PASSWORD," & _
                          "CARDSN,FPSECURITYLEVEL,STAT_ACTIVE,STAT_AUTOMATCH,STAT_FPUSER,STAT_PASSUSER,STAT_SCUSER")
         End If
 
@@ -235,7 +235,7 @@ Module common
                     valid = False
                 End If
 
-                If Not CheckValid(.firstName, INPUTTYPE.LNAME) Then
+                If Not CheckValid(.firstName, INPUTTYPE.FNAME) Then
                     log &= j.ToString & ": " & .userID & " - First name (" & .firstName & ") invalid!" & _
                         vbNewLine
                     valid = False
@@ -248,7 +248,7 @@ Module common
                 End If
 
                 ' An empty or Nothing other name is allowed, as for the password below.
-                If .otherName <> Nothing AndAlso Not CheckValid(.otherName, INPUTTYPE.LNAME) Then
+                If .otherName <> Nothing AndAlso Not CheckValid(.otherName, INPUTTYPE.ONAME) Then
                     log &= j.ToString & ": " & .userID & " - Other name (" & .otherName & ") invalid!" & _
                         vbNewLine
                     valid = False
@@ -328,7 +328,7 @@ Module common
                     ' Fields are not quoted. Names are checked only for percent and quotes, so a
                     ' comma in any field adds columns when the file is read back. Status flags are
                     ' written as True or False, which ReadCSV parses.
-                    sr.WriteLine(.userID & DEL & .lastName & DEL & .firstName & DEL & .otherName & DEL & _
+                    sw.WriteLine(.userID & DEL & .lastName & DEL & .firstName & DEL & .otherName & DEL & _
                     CStr(.adminLevel) & DEL & sDeps & DEL & sags & DEL & _
                         .password & DEL & .cardsn & DEL & CStr(.fingerprintSecurityLevel) & DEL & _
                         .status.active & DEL & .status.autoMatch & DEL & .status.fingerprint & DEL & _
@@ -341,7 +341,7 @@ Module common
             End With
         Next
 
-        sr.Close()
+        sw.Close()
         WriteCSV = True
     End Function
 
@@ -351,8 +351,6 @@ Module common
     ''' </summary>
     Public Function CheckValid(ByVal value As String, ByVal type As INPUTTYPE, _
         Optional ByVal len As Integer = 15, Optional ByVal ACTAValidChars As Boolean = True) As Boolean
-        Dim bad As Boolean = False
-
         'CHECK FOR UNSET VALUES
         If value = "" Then
             Return False
@@ -380,7 +378,7 @@ Module common
                     If value.Length < len Then Return True
             End Select
         End If
-        Return bad
+        Return False
     End Function
 
     Private Function StripInvalid(ByVal line As String, ByVal length As Integer) As String
@@ -396,15 +394,15 @@ Module common
     ''' yields False.
     ''' </summary>
     Private Function CheckBoolean(ByVal value As String) As Boolean
-        Dim bad As Boolean = False
+        Dim valid As Boolean = False
         Try
             If value <> "" Then
                 Dim b As Boolean = Convert.ToBoolean(value)
-                bad = True
+                valid = True
             End If
         Catch E As Exception
-            bad = False
+            valid = False
         End Try
-        Return bad
+        Return valid
     End Function
 End Module
