@@ -19,7 +19,7 @@ Public Class frmMain
         If TypeOf e.UserState Is String() Then status = e.UserState(0) Else newlogline = CStr(e.UserState)
         UpdateStatus()
         ProgressBar.Visible = True
-        If e.ProgressPercentage >= 1 & e.ProgressPercentage <= 100 Then
+        If e.ProgressPercentage >= 1 And e.ProgressPercentage <= 100 Then
             ProgressBar.Value = e.ProgressPercentage
         End If
     End Sub
@@ -91,7 +91,7 @@ Public Class frmMain
                 'Add the user to the BelsaNix
                 myAtekDB.addUser(NewSessionID, usr)
                 'Print a log message so we know what's happening
-                newlogline = "(" & normalstep.ToString & ") Added: " & usr.userID.ToString & " - " & usr.firstName & "  " & usr.lastName
+                newlogline = "(" & normalstep.ToString & ") Added: " & usr.userID & " - " & usr.firstName & "  " & usr.lastName
                 workerlink.ReportProgress(percentcomplete, newlogline)
                 ' Counts only users that were added or updated. Skipped and failed users do not
                 ' advance it, so it also drives the progress ratio.
@@ -144,7 +144,7 @@ Public Class frmMain
             workerlink.ReportProgress(1, newlogline)
         End If
         Try
-            'Ligout gracefully
+            'Logout gracefully
             myAtekDB.logout(NewSessionID)
         Catch ex As Exception
             ' Only a lost session is reported to the user. Other logout errors are ignored.
@@ -155,7 +155,7 @@ Public Class frmMain
     End Sub
 
     Private Function UsersDown() As Boolean
-        Dim CSVString As String 'useed for debugging
+        Dim CSVString As String 'The lines WriteCSV logs
         Dim myAtekDB As BelsaNixWSDL.BelsaNix 'New instance of BelsaNix WSDL
         Dim myUsers As BelsaNixWSDL.User() 'The returned user list
         Dim myCriteria As BelsaNixWSDL.getUsersCriteria 'The search criteria when searching for users
@@ -165,8 +165,7 @@ Public Class frmMain
         Dim NewSessionID As String 'sessionID returned from Kiosk
         Dim SaveDialogBox As New SaveFileDialog 'New Save file dialog.
         Dim normalstep As Integer 'Counting integer
-        Dim GroupName As String 'Temp variable used to query for groupname
-        Dim GroupID As Integer 'Temp variable used to query for GroupID
+        Dim DeptIndex As Integer 'Index of a group's department in myDepartments
         Dim HeaderFlag As Boolean 'Used to declare if process header or not
         myAtekDB = New BelsaNixWSDL.BelsaNix 'Initialize the WSDL
         myAtekDB.Url = "http://" & txtIP.Text.Trim & "/cgi-bin/rpcrouter" ' Set URL for webservice
@@ -233,21 +232,18 @@ Public Class frmMain
                 MsgBox("No Access Groups Found.  Proceeding...", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "No Access Groups Found")
             End If
             normalstep = 1
-            GroupName = ""
-            GroupID = 0
             txtLog.Text = txtLog.Text & "Found the Following Access Groups: " & vbCrLf
             ' Each group's department name comes from myDepartments, so groups are listed only when
             ' departments were returned.
             If Not myGroups Is Nothing AndAlso Not myDepartments Is Nothing Then
-                For Each grou In myGroups ' Display the group ID for every group returned
-                    GroupName = ""
-                    GroupID = 0
-                    ' GroupID is used here as an index into myDepartments, not as a group ID. The search
-                    ' stops at the array's end when the group's departmentID is not in myDepartments.
-                    Do Until GroupID = myDepartments.Length OrElse (grou.departmentID = myDepartments(GroupID).departmentID)
-                        GroupID += 1
+                For Each group In myGroups ' Display the group ID for every group returned
+                    DeptIndex = 0
+                    ' The search stops at the array's end when the group's departmentID is not in
+                    ' myDepartments.
+                    Do Until DeptIndex = myDepartments.Length OrElse (group.departmentID = myDepartments(DeptIndex).departmentID)
+                        DeptIndex += 1
                     Loop
-                    txtLog.Text = txtLog.Text & normalstep & " - " & grou.groupID & ": " & grou.groupName & " (" & If(GroupID < myDepartments.Length, myDepartments(GroupID).departmentName, "Invalid Department") & ")" & vbCrLf
+                    txtLog.Text = txtLog.Text & normalstep & " - " & group.groupID & ": " & group.groupName & " (" & If(DeptIndex < myDepartments.Length, myDepartments(DeptIndex).departmentName, "Invalid Department") & ")" & vbCrLf
                     normalstep += 1
                 Next
             End If
@@ -298,13 +294,13 @@ Public Class frmMain
     End Sub
 
     Private Sub btnUsersUp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnUsersUp.Click
-        Dim SaveDialogBox As New OpenFileDialog
+        Dim OpenDialogBox As New OpenFileDialog
         Dim HeaderFlag As Boolean
 
         ' A fresh list is made on every click so users from an earlier file are not uploaded
         ' again.
         csvusers = New BelsaNixUsers
-        With SaveDialogBox
+        With OpenDialogBox
             .Title = "Save User Data"
             .Filter = "Comma Seperated Values (*.csv)|*.csv"
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -315,7 +311,7 @@ Public Class frmMain
                         HeaderFlag = False
                     End If
                     ' A False result ends the click quietly and leaves the controls enabled.
-                    If Not ReadCSV(csvusers, SaveDialogBox.FileName, txtLog.Text, HeaderFlag) Then
+                    If Not ReadCSV(csvusers, OpenDialogBox.FileName, txtLog.Text, HeaderFlag) Then
                         Exit Sub
                     End If
                 Catch ex As Exception
