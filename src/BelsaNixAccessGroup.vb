@@ -2,7 +2,7 @@
 ''' Holds one web-service Group in a public field; the constructor sets nothing.
 ''' </summary>
 Public Class BelsaNixAccessGroup
-    Public actadepartment As BelsaNixWSDL.Group
+    Public actagroup As BelsaNixWSDL.Group
 
     Public Sub New()
 

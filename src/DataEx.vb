@@ -11,10 +11,10 @@ Public Class DataEx
 
         Dim BelsaNixGate As New BelsaNix
         Dim UsersAdded, UsersUploaded As Integer
-        Dim ActReturn As common.ACTION
+        Dim Erroring As common.ACTION
         Dim SessionString, Message, StatusMessage As String
-        Dim UsersActReturn As common.ACTION = common.ACTION.UNDECLARED
-        ActReturn = common.ACTION.UNDECLARED
+        Dim Existing As common.ACTION = common.ACTION.UNDECLARED
+        Erroring = common.ACTION.UNDECLARED
         BelsaNixGate.Url = "http://" & IP & "/cgi-bin/rpcrouter"
         SessionString = ""
         Try
@@ -35,18 +35,18 @@ Public Class DataEx
             Message = ""
             Try
                 BelsaNixGate.addUser(CLng(SessionString), CurrentUser)
-                Message = "(" & UsersAdded.ToString & ") Added: " & CurrentUser.userID.ToString & " - " & CurrentUser.firstName & "  " & CurrentUser.lastName & (ControlChars.NewLine)
+                Message = "(" & UsersAdded.ToString & ") Added: " & CurrentUser.userID & " - " & CurrentUser.firstName & "  " & CurrentUser.lastName & (ControlChars.NewLine)
                 UsersUploaded += 1
             Catch ex2 As Exception
                 If ex2.Message = "ID already exist" Then
-                    If UsersActReturn = common.ACTION.UNDECLARED Then
+                    If Existing = common.ACTION.UNDECLARED Then
                         If MsgBox("The user (" & CurrentUser.userID & ") already exists.  Would you like to update existing users?", MsgBoxStyle.YesNo, "Existing Users") = MsgBoxResult.Yes Then
-                            UsersActReturn = common.ACTION.DONOTIGNORE
+                            Existing = common.ACTION.DONOTIGNORE
                         Else
-                            UsersActReturn = common.ACTION.IGNORE
+                            Existing = common.ACTION.IGNORE
                         End If
                     End If
-                    If UsersActReturn = common.ACTION.DONOTIGNORE Then
+                    If Existing = common.ACTION.DONOTIGNORE Then
                         Try
                             BelsaNixGate.updateUser(CLng(SessionString), CurrentUser.userID.Trim, CurrentUser)
                             Message = "(" & UsersAdded.ToString & ") Updated: " & CurrentUser.userID & " - " & CurrentUser.firstName & "  " & CurrentUser.lastName & (ControlChars.NewLine)
@@ -56,11 +56,11 @@ Public Class DataEx
                         End Try
                     End If
                 Else
-                    If ActReturn <> common.ACTION.IGNORE Then
+                    If Erroring <> common.ACTION.IGNORE Then
                         If MsgBox("Error: " & ex2.Message & ControlChars.NewLine & ControlChars.NewLine & "Would you like to continue to see error mesages?", MsgBoxStyle.YesNo, "ADD USER ERROR") = MsgBoxResult.No Then
-                            ActReturn = common.ACTION.IGNORE
+                            Erroring = common.ACTION.IGNORE
                         Else
-                            ActReturn = common.ACTION.DONOTIGNORE
+                            Erroring = common.ACTION.DONOTIGNORE
                         End If
                     End If
                 End If
